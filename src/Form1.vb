@@ -60,7 +60,15 @@ Partial Public Class Form1
 
 
 
-    Private WithEvents ws As AxMSWinsockLib.AxWinsock
+    Private WithEvents ws As Object
+
+    ' The packet last received, the settings image, the status bytes after it and the packet to send.
+    Dim RX() As Byte
+    Dim EEPROM(511) As Byte
+    Dim STATUS() As Byte
+    Dim TX_BUF() As Byte
+    Dim STATUS_TXT As String
+    Dim WX_TXT As String
 
     ''' <summary>
     ''' Resets every settings field so values from an earlier read or another device do not stay on
