@@ -333,7 +333,6 @@ Partial Public Class Form1
         ReDim hexout(100) ' Clear buffer
         TextBox2.Text = ""
         TextBox3.Text = ""
-        TextBox4.Text = ""
         TextBox5.Text = ""
 
         idx = 0

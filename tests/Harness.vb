@@ -18,6 +18,17 @@ Public Module Harness
         Return form.Controls.Find(name, True)(0)
     End Function
 
+    ' Brings the control's tab to the front, as a user must before clicking it.
+    Public Sub Click(ByVal form As Form, ByVal name As String)
+        Dim button As Control = Ctl(form, name)
+        Dim page As Control = button.Parent
+        Do Until page Is Nothing OrElse TypeOf page Is TabPage
+            page = page.Parent
+        Loop
+        If page IsNot Nothing Then DirectCast(Ctl(form, "TabControl1"), TabControl).SelectedTab = page
+        DirectCast(button, Button).PerformClick()
+    End Sub
+
     Public Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
         Dim deadline As Date = Now.AddSeconds(15)
         Do Until condition()
@@ -70,7 +81,7 @@ Public Class FakeDevice
     End Sub
 
     Public Sub AcceptFrom(ByVal form As WindowsApplication1.Form1)
-        DirectCast(Ctl(form, "Button5"), Button).PerformClick()
+        Click(form, "Button5")
         Assert.True(WaitFor(Function() listener.Pending()), "no connection came")
         Peer = listener.AcceptTcpClient()
         Peer.ReceiveTimeout = 5000

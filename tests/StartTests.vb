@@ -24,7 +24,7 @@ Public Class StartTests
         Using device As New FakeDevice()
             device.AcceptFrom(form)
             Assert.Equal("断开", Ctl(form, "Button5").Text)
-            Ctl(form, "Button5").PerformClick()
+            Click(form, "Button5")
             Assert.Equal("连接", Ctl(form, "Button5").Text)
             Dim buffer(0) As Byte
             Assert.Equal(0, device.Peer.GetStream().Read(buffer, 0, 1))
