@@ -6,6 +6,6 @@ Imports System.Runtime.InteropServices
 Public Class WshShell
     Public Sub Run(ByVal command As String)
         Dim parts As String() = command.Split(New Char() {" "c}, 2)
-        Process.Start(parts(0), If(parts.Length > 1, parts(1), ""))
+        Process.Start(New ProcessStartInfo(parts(0), If(parts.Length > 1, parts(1), "")) With {.UseShellExecute = False})
     End Sub
 End Class
