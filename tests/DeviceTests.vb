@@ -104,8 +104,7 @@ Public Class DeviceTests
             Assert.Equal(AscW("/"), image(144))
             Assert.StartsWith("#HELLO" & vbCrLf & vbCrLf & "42 48 34 58 59 5A 00 ", Ctl(form, "TextBox5").Text)
             Assert.Equal("连接", Ctl(form, "Button5").Text)
-            Dim buffer(0) As Byte
-            Assert.Equal(0, device.Peer.GetStream().Read(buffer, 0, 1))
+            Assert.True(device.ClosedByForm())
         End Using
         form.Dispose()
     End Sub

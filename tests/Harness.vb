@@ -101,6 +101,11 @@ Public Class FakeDevice
         Return bytes.ToArray()
     End Function
 
+    Public Function ClosedByForm() As Boolean
+        Dim buffer(0) As Byte
+        Return Peer.GetStream().Read(buffer, 0, 1) = 0
+    End Function
+
     Public Sub Send(ByVal data As Byte())
         Peer.GetStream().Write(data, 0, data.Length)
     End Sub

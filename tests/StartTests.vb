@@ -1,5 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
 Imports System.Reflection
 
 Public Class StartTests
@@ -26,8 +24,7 @@ Public Class StartTests
             Assert.Equal("断开", Ctl(form, "Button5").Text)
             Click(form, "Button5")
             Assert.Equal("连接", Ctl(form, "Button5").Text)
-            Dim buffer(0) As Byte
-            Assert.Equal(0, device.Peer.GetStream().Read(buffer, 0, 1))
+            Assert.True(device.ClosedByForm())
         End Using
         form.Dispose()
     End Sub
