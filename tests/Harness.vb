@@ -85,7 +85,7 @@ Public Class FakeDevice
         Assert.True(WaitFor(Function() listener.Pending()), "no connection came")
         Peer = listener.AcceptTcpClient()
         Peer.ReceiveTimeout = 5000
-        Assert.True(WaitFor(Function() CInt(DirectCast(Ctl(form, "AxWinsock1"), Object).CtlState) = 7))
+        Assert.True(WaitFor(Function() CInt(Ctl(form, "AxWinsock1").CtlState) = 7))
     End Sub
 
     ' The bytes that arrive until there are at least as many as expected, or time runs out.

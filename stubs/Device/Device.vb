@@ -32,7 +32,7 @@ Module Device
             client = listener.AcceptTcpClient()
             Console.WriteLine("connected")
             Try
-                Serve(client)
+                Serve()
             Catch ex As IOException
             End Try
             client.Close()
@@ -40,21 +40,21 @@ Module Device
         Loop
     End Sub
 
-    Sub Serve(ByVal connection As TcpClient)
-        Dim stream As NetworkStream = connection.GetStream()
+    Sub Serve()
+        Dim stream As NetworkStream = client.GetStream()
         Dim pending As New List(Of Byte)
         Dim buffer(4095) As Byte
         Dim count As Integer = stream.Read(buffer, 0, buffer.Length)
         Do While count > 0
             pending.AddRange(buffer.Take(count))
-            Do While pending.Count > 0 AndAlso Answer(connection, pending)
+            Do While pending.Count > 0 AndAlso Answer(pending)
             Loop
             count = stream.Read(buffer, 0, buffer.Length)
         Loop
     End Sub
 
     ' Takes one request off the front of pending and answers it; False while it is still partial.
-    Function Answer(ByVal connection As TcpClient, ByVal pending As List(Of Byte)) As Boolean
+    Function Answer(ByVal pending As List(Of Byte)) As Boolean
         Dim text As String = Encoding.ASCII.GetString(pending.ToArray())
         If text.StartsWith("#HELLO") Then
             ' A write's 518 bytes may come in parts: a lone "#HELLO" is a read only when nothing
@@ -65,10 +65,10 @@ Module Device
                 Console.WriteLine("image written")
                 Return True
             End If
-            If pending.Count > 6 OrElse connection.Client.Poll(300000, SelectMode.SelectRead) Then Return False
+            If pending.Count > 6 OrElse client.Client.Poll(300000, SelectMode.SelectRead) Then Return False
             pending.Clear()
             Dim reply As Byte() = Encoding.ASCII.GetBytes("#HELLO").Concat(image).Concat(Encoding.ASCII.GetBytes(statusLines)).ToArray()
-            connection.GetStream().Write(reply, 0, reply.Length)
+            client.GetStream().Write(reply, 0, reply.Length)
             Console.WriteLine("image read")
             Return True
         End If
