@@ -136,6 +136,7 @@ Partial Public Class Form1
 
                 ' Text fields end at the first zero byte or at their fixed limit, here bytes 0-6
                 ' (seven characters).
+                TextBox1.Text = ""
                 For K = 0 To 6
                     If EEPROM(K) = 0 Then Exit For
                     TextBox1.Text = TextBox1.Text & Chr(EEPROM(K))
@@ -144,6 +145,7 @@ Partial Public Class Form1
                 K = 7
                 TextBox2.Text = EEPROM(K)
 
+                TextBox3.Text = ""
                 For K = 9 To 15
                     If EEPROM(K) = 0 Then Exit For
                     TextBox3.Text = TextBox3.Text & Chr(EEPROM(K))
@@ -158,6 +160,7 @@ Partial Public Class Form1
                 End If
 
                 ' Bytes 64-126 hold up to 63 characters.
+                TextBox39.Text = ""
                 For K = 64 To 126
                     If EEPROM(K) = 0 Then Exit For
                     TextBox39.Text = TextBox39.Text & Chr(EEPROM(K))
@@ -224,6 +227,7 @@ Partial Public Class Form1
 
                 ' Fixed width of eight bytes with no zero check, so zero bytes are copied as
                 ' Chr(0) too.
+                TextBox43.Text = ""
                 For K = 145 To 152
                     TextBox43.Text = TextBox43.Text & Chr(EEPROM(K))
                 Next
@@ -231,6 +235,7 @@ Partial Public Class Form1
                 K = 153
                 TextBox11.Text = Chr(EEPROM(K))
 
+                TextBox9.Text = ""
                 For K = 154 To 162
                     TextBox9.Text = TextBox9.Text & Chr(EEPROM(K))
                 Next
@@ -286,12 +291,14 @@ Partial Public Class Form1
 
                 K = 272
                 TextBox46.Text = Chr(EEPROM(K))
+                TextBox24.Text = ""
                 For K = 273 To 280
                     TextBox24.Text = TextBox24.Text & Chr(EEPROM(K))
                 Next
 
                 K = 281
                 TextBox47.Text = Chr(EEPROM(K))
+                TextBox7.Text = ""
                 For K = 282 To 290
                     TextBox7.Text = TextBox7.Text & Chr(EEPROM(K))
                 Next
@@ -300,6 +307,7 @@ Partial Public Class Form1
                 TextBox48.Text = Chr(EEPROM(K))
 
                 ' Bytes 325-381 hold up to 57 characters.
+                TextBox44.Text = ""
                 For K = 325 To 381
                     If EEPROM(K) = 0 Then Exit For
 
@@ -482,6 +490,7 @@ Partial Public Class Form1
                 End If
 
                 ' Bytes 432-495 hold up to 64 characters.
+                TextBox8.Text = ""
                 For K = 432 To 495
                     If EEPROM(K) = 0 Then Exit For
                     TextBox8.Text = TextBox8.Text & Chr(EEPROM(K))

@@ -281,7 +281,6 @@ Partial Public Class Form1
         Try
             CLEAN()
             ' The command is only sent while connected (state 7), but CLEAN runs first either way.
-            ' Send errors are swallowed with no message.
             If AxWinsock1.CtlState = 7 Then
 
                 AxWinsock1.SendData("#INSTALL")
@@ -292,6 +291,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            MsgBox("网络未链接")
         End Try
 
     End Sub
@@ -309,6 +309,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            MsgBox("网络未链接")
         End Try
 
     End Sub
@@ -343,7 +344,7 @@ Partial Public Class Form1
             Dim strtemp As String = Mid(input, ii, 1)
             check = AscW(strtemp)
 
-            If check > 128 Then 'Chinese
+            If check > 2047 Then 'Chinese
 
                 ' Low 6 bits plus 0x80 give the last byte. For "中" (20013): 20013 - 312*64 = 45,
                 ' so c = 173 (0xAD). Int floors the Double from "/", so these act as integer
@@ -376,9 +377,16 @@ Partial Public Class Form1
                 hexout(idx) = b : idx = idx + 1
                 hexout(idx) = c : idx = idx + 1
 
+            ElseIf check > 127 Then
+
+                ' Code points 128-2047 take two bytes: the top 5 bits plus 0xC0, then the low 6
+                ' bits plus 0x80. For "é" (233): C3 A9.
+                hexout(idx) = Int(check / 64) + 192 : idx = idx + 1
+                hexout(idx) = check - Int(check / 64) * 64 + 128 : idx = idx + 1
+
             Else
 
-                ' Code points up to 128 fit in one byte and are stored unchanged.
+                ' Code points up to 127 fit in one byte and are stored unchanged.
                 hexout(idx) = AscW(strtemp)
                 idx = idx + 1
 

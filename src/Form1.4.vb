@@ -973,7 +973,6 @@ Partial Public Class Form1
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
 
-        ' Any error while sending is ignored without a message.
         Try
 
             If (AxWinsock1.CtlState = 7) Then
@@ -988,6 +987,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            MsgBox("网络未链接")
         End Try
 
     End Sub
@@ -1008,6 +1008,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            MsgBox("网络未链接")
         End Try
 
     End Sub
@@ -1028,6 +1029,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            MsgBox("网络未链接")
         End Try
 
     End Sub
@@ -1048,6 +1050,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            MsgBox("网络未链接")
         End Try
 
     End Sub

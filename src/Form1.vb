@@ -219,6 +219,7 @@ Partial Public Class Form1
 
         Catch ex As Exception
 
+            MsgBox("网络未链接")
         End Try
 
     End Sub

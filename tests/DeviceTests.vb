@@ -63,6 +63,22 @@ Public Class DeviceTests
         form.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub AnotherHelloReplacesTheTextFields()
+        Dim form As WindowsApplication1.Form1 = NewForm()
+        Using device As New FakeDevice()
+            device.AcceptFrom(form)
+            For Each pair In {({"BH4XYZ", "c180"}), ({"BG2AB", "c090"})}
+                Dim image(511) As Byte
+                Encoding.ASCII.GetBytes(pair(0)).CopyTo(image, 0)
+                device.Send(Encoding.ASCII.GetBytes("#HELLO").Concat(image).Concat(Status("5", pair(1))).ToArray())
+                Assert.True(WaitFor(Function() Ctl(form, "Label74").Text = pair(1).Substring(1) & " °"))
+            Next
+        End Using
+        Assert.Equal("BG2AB", Ctl(form, "TextBox1").Text)
+        form.Dispose()
+    End Sub
+
     ' Fills a connected form; connecting clears every field.
     Private Shared Sub Fill(ByVal form As WindowsApplication1.Form1)
         Dim texts As New Dictionary(Of String, String) From {
