@@ -5,6 +5,11 @@ Public Class DeviceTests
         Return Encoding.UTF8.GetBytes("V1.5" & vbCrLf & "srv.example" & vbCrLf & "14580" & vbCrLf & login & vbCrLf & weather & vbCrLf & "1200" & vbCrLf)
     End Function
 
+    ' The device's answer to a read: the tag, the 512-byte image and the status lines.
+    Private Shared Function HelloReply(ByVal image As Byte(), ByVal status As Byte()) As Byte()
+        Return Encoding.ASCII.GetBytes("#HELLO").Concat(image).Concat(status).ToArray()
+    End Function
+
     Private Shared Function ReadInto(ByVal form As WindowsApplication1.Form1, ByVal image As Byte(), ByVal status As Byte()) As List(Of String)
         Using device As New FakeDevice()
             device.AcceptFrom(form)
@@ -12,7 +17,7 @@ Public Class DeviceTests
                 Sub()
                     Click(form, "Button4")
                     Assert.Equal("#HELLO", Encoding.ASCII.GetString(device.Received(6)))
-                    device.Send(Encoding.ASCII.GetBytes("#HELLO").Concat(image).Concat(status).ToArray())
+                    device.Send(HelloReply(image, status))
                     Assert.True(WaitFor(Function() Ctl(form, "Label62").Text = "1200"))
                 End Sub)
         End Using
@@ -71,7 +76,7 @@ Public Class DeviceTests
             For Each pair In {({"BH4XYZ", "c180"}), ({"BG2AB", "c090"})}
                 Dim image(511) As Byte
                 Encoding.ASCII.GetBytes(pair(0)).CopyTo(image, 0)
-                device.Send(Encoding.ASCII.GetBytes("#HELLO").Concat(image).Concat(Status("5", pair(1))).ToArray())
+                device.Send(HelloReply(image, Status("5", pair(1))))
                 Assert.True(WaitFor(Function() Ctl(form, "Label74").Text = pair(1).Substring(1) & " °"))
             Next
         End Using
