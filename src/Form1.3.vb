@@ -73,7 +73,7 @@ Partial Public Class Form1
             If Button5.Text = "连接" Then
                 ' CtlState 7 is the Winsock connected state, so a second connect on a live socket
                 ' is skipped.
-                If AxWinsock1.CtlState = 7 Then Exit Sub
+                If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then Exit Sub
                 AxWinsock1.RemoteHost = Me.TextBox31.Text
                 AxWinsock1.RemotePort = 60000
                 ' Winsock Connect returns before the connection is made, so the caption switches
@@ -281,7 +281,7 @@ Partial Public Class Form1
         Try
             CLEAN()
             ' The command is only sent while connected (state 7), but CLEAN runs first either way.
-            If AxWinsock1.CtlState = 7 Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
 
                 AxWinsock1.SendData("#INSTALL")
 
@@ -300,7 +300,7 @@ Partial Public Class Form1
         Try
             CLEAN()
             ' Same guard as Button7, sending "#RESET" instead of "#INSTALL".
-            If AxWinsock1.CtlState = 7 Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
 
                 AxWinsock1.SendData("#RESET")
             Else

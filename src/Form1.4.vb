@@ -943,7 +943,7 @@ Partial Public Class Form1
             TextBox5.Text = "#HELLO" + a + vbCrLf
 
             ' State 7 is the Winsock control's connected state.
-            If (AxWinsock1.CtlState = 7) Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
 
                 AxWinsock1.SendData(TX_BUF)
 
@@ -975,7 +975,7 @@ Partial Public Class Form1
 
         Try
 
-            If (AxWinsock1.CtlState = 7) Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
 
                 AxWinsock1.SendData("#GATE_RF_TEST")
 
@@ -996,7 +996,7 @@ Partial Public Class Form1
 
         Try
 
-            If (AxWinsock1.CtlState = 7) Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
 
                 AxWinsock1.SendData("#GATE_IS_TEST")
 
@@ -1017,7 +1017,7 @@ Partial Public Class Form1
 
         Try
 
-            If (AxWinsock1.CtlState = 7) Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
 
                 AxWinsock1.SendData("#WX_RF_TEST")
 
@@ -1038,7 +1038,7 @@ Partial Public Class Form1
 
         Try
 
-            If (AxWinsock1.CtlState = 7) Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
 
                 AxWinsock1.SendData("#WX_IS_TEST")
 
