@@ -73,7 +73,7 @@ Partial Public Class Form1
                 For i = 0 To LL - 1
                     STATUS(i) = RX(K)
                     K = K + 1
-                    V = Val(STATUS(i))
+                    V = STATUS(i)
                     STATUS_TXT = STATUS_TXT & Chr(V)
                     TextBox6.Text = TextBox6.Text & Chr(V)
                 Next
@@ -652,7 +652,7 @@ Partial Public Class Form1
         Catch ex As Exception
             ' Any exception while parsing or filling lands here as a single message box. Fields
             ' filled before the fault keep their new values.
-            MsgBox("参数填写有错误，修改后重新写入" & vbCrLf & "地址： 0x" & Hex(Val(ADDR)))
+            MsgBox("参数填写有错误，修改后重新写入" & vbCrLf & "地址： 0x" & Hex(ADDR))
         End Try
 
     End Sub

@@ -965,7 +965,7 @@ Partial Public Class Form1
 
             ' idx still holds the offset that was being written when the error came, shown in hex.
             ' For example, an empty TextBox10 fails at offset 144 and shows 0x90.
-            MsgBox("参数填写有错误，修改后重新写入" + vbCrLf + "地址： 0x" + Hex(Val(idx)))
+            MsgBox("参数填写有错误，修改后重新写入" + vbCrLf + "地址： 0x" + Hex(idx))
 
         End Try
 
